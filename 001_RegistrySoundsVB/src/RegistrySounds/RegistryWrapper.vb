@@ -1,0 +1,98 @@
+Imports Microsoft.Win32
+Imports System.Xml
+
+Namespace RegistrySounds
+    ''' <summary>
+    ''' Reads and writes the current user's event sound assignments under HKEY_CURRENT_USER.
+    ''' </summary>
+    Public Class RegistryWrapper
+
+        Private hivePrefix As String = "AppEvents\Schemes\Apps\.Default\"
+
+        Private hiveSuffix As String = "\.current"
+
+        Public Function GetSystemSound() As RegSound.RegSoundDataTable
+
+            Dim regKey As RegistryKey = Registry.CurrentUser
+            Dim soundKey As String = hivePrefix
+            Dim key As RegistryKey = regKey.OpenSubKey(soundKey)
+            Dim keys As String() = key.GetSubKeyNames()
+            Dim soundDataTable As New RegSound.RegSoundDataTable()
+            Dim soundData As RegSound.RegSoundRow
+            For Each s As String In keys
+                soundData = soundDataTable.NewRegSoundRow()
+                soundData.SoundName = s
+                ' The empty name reads the key's default value, which is the event's sound file.
+                soundData.SoundFile = My.Computer.Registry.CurrentUser.OpenSubKey(getRegKeyPath(s)).GetValue("")
+                soundDataTable.Rows.Add(soundData)
+            Next
+
+            Return soundDataTable
+
+        End Function
+
+        Public Sub SetSystemSound(ByVal sounds As RegSound.RegSoundDataTable, ByVal soundPath As String)
+
+            Dim key As Microsoft.Win32.RegistryKey
+            For Each soundRowData As RegSound.RegSoundRow In sounds
+                ' Opened writable because SetValue needs write access; every listed event gets the
+                ' same path.
+                key = My.Computer.Registry.CurrentUser.OpenSubKey(getRegKeyPath(soundRowData.SoundName), True)
+                key.SetValue("", soundPath, RegistryValueKind.String)
+            Next
+
+        End Sub
+
+        Public Sub SaveSystemSound(ByVal sounds As RegSound.RegSoundDataTable, ByVal savePath As String)
+
+            sounds.WriteXml(savePath)
+
+        End Sub
+
+        Public Sub RestoreSystemSound(ByVal savePath As String)
+
+            Dim dt As New RegSound.RegSoundDataTable()
+            Dim readerSettings As New XmlReaderSettings()
+            ' Prohibiting DTDs and clearing the resolver stops the backup file from loading
+            ' external documents.
+            readerSettings.DtdProcessing = DtdProcessing.Prohibit
+            readerSettings.XmlResolver = Nothing
+            Using reader As XmlReader = XmlReader.Create(savePath, readerSettings)
+                dt.ReadXml(reader)
+            End Using
+            Dim key As RegistryKey
+            ' Only events named in the file change; all others keep their current sound.
+            For Each soundRowData As RegSound.RegSoundRow In dt
+                key = My.Computer.Registry.CurrentUser.OpenSubKey(getRegKeyPath(soundRowData.SoundName), True)
+                key.SetValue("", soundRowData.SoundFile, RegistryValueKind.String)
+            Next
+
+        End Sub
+
+        Public Sub PlayRegistrySound(ByVal soundFile As String)
+
+            ' An empty file name plays nothing.
+            If soundFile <> "" Then
+                Dim i As Integer = soundFile.IndexOf("\"c)
+                If i <> 0 Then
+
+                Else
+                    soundFile = "%SystemRoot%" & "\\" & "media" & "\\" & soundFile
+                End If
+
+                My.Computer.Audio.Play(soundFile)
+            End If
+
+        End Sub
+
+        Private Function getRegKeyPath(ByVal s As String) As String
+
+            ' For event "X" this gives "AppEvents\Schemes\Apps\.Default\X\.current", whose default
+            ' value holds that event's sound file.
+            Return hivePrefix + s + hiveSuffix
+
+        End Function
+
+    End Class
+
+End Namespace
