@@ -5,6 +5,8 @@ Public Class RegistryWrapperTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         File.Delete(backupFile)
+        RemoveEvent("nocurrent")
+        RemoveEvent("novalue")
     End Sub
 
     <Fact>
@@ -32,6 +34,19 @@ Public Class RegistryWrapperTests
 
         Assert.Equal(Wav("exclamation.wav"), EventFile("systemasterisk"))
         Assert.Equal(Wav("asterisk.wav"), EventFile("systemexclamation"))
+    End Sub
+
+    <Fact>
+    Public Sub AnEventWithNoCurrentKeyOrNoFileIsBackedUpAndRestoredWithNoFile()
+        AddEventWithNoFile("nocurrent", False)
+        AddEventWithNoFile("novalue", True)
+        Dim wrapper As New RegistryWrapper()
+        wrapper.SaveSystemSound(wrapper.GetSystemSound(), backupFile)
+
+        wrapper.RestoreSystemSound(backupFile)
+
+        Assert.Equal("", EventFile("nocurrent"))
+        Assert.Equal("", EventFile("novalue"))
     End Sub
 
     <Fact>

@@ -15,6 +15,15 @@ Module SoundEvents
         End Using
     End Sub
 
+    ' Adds an event with no .current key, or with one that holds no file.
+    Public Sub AddEventWithNoFile(ByVal name As String, ByVal withCurrentKey As Boolean)
+        Registry.CurrentUser.CreateSubKey(Scheme & name & If(withCurrentKey, "\.current", "")).Close()
+    End Sub
+
+    Public Sub RemoveEvent(ByVal name As String)
+        Registry.CurrentUser.DeleteSubKeyTree(Scheme & name, False)
+    End Sub
+
     Public Function EventFile(ByVal name As String) As String
         Using key As RegistryKey = Registry.CurrentUser.OpenSubKey(Scheme & name & "\.current")
             Return CStr(key.GetValue(""))

@@ -157,7 +157,7 @@ Partial Class frmMainForm
         Me.Play.ImageLayout = System.Windows.Forms.DataGridViewImageCellLayout.Zoom
         Me.Play.Name = "Play"
         Me.Play.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
-        Me.Play.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.Automatic
+        Me.Play.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         '
         'frmMainForm
         '

@@ -64,8 +64,8 @@ Public Class frmMainForm
     Private Sub RegSoundDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles RegSoundDataGridView.CellContentClick
 
         ' Column 2 is the Play image column and the file name sits in column 1, so reordering the
-        ' designer columns breaks this lookup.
-        If e.ColumnIndex = 2 Then
+        ' designer columns breaks this lookup. A click on the header (row -1) plays nothing.
+        If e.ColumnIndex = 2 AndAlso e.RowIndex >= 0 Then
             Dim t As DataGridViewTextBoxCell = Me.RegSoundDataGridView.Rows(e.RowIndex).Cells(e.ColumnIndex - 1)
 
 

@@ -17,13 +17,17 @@ Namespace RegistrySounds
             Dim soundKey As String = hivePrefix
             Dim key As RegistryKey = regKey.OpenSubKey(soundKey)
             Dim keys As String() = key.GetSubKeyNames()
+            key.Close()
             Dim soundDataTable As New RegSound.RegSoundDataTable()
             Dim soundData As RegSound.RegSoundRow
             For Each s As String In keys
                 soundData = soundDataTable.NewRegSoundRow()
                 soundData.SoundName = s
-                ' The empty name reads the key's default value, which is the event's sound file.
-                soundData.SoundFile = My.Computer.Registry.CurrentUser.OpenSubKey(getRegKeyPath(s)).GetValue("")
+                ' The empty name reads the key's default value, which is the event's sound file; an
+                ' event with no .current key or no value has none.
+                key = My.Computer.Registry.CurrentUser.OpenSubKey(getRegKeyPath(s))
+                soundData.SoundFile = If(key?.GetValue(""), "")
+                key?.Close()
                 soundDataTable.Rows.Add(soundData)
             Next
 
@@ -35,10 +39,11 @@ Namespace RegistrySounds
 
             Dim key As Microsoft.Win32.RegistryKey
             For Each soundRowData As RegSound.RegSoundRow In sounds
-                ' Opened writable because SetValue needs write access; every listed event gets the
-                ' same path.
-                key = My.Computer.Registry.CurrentUser.OpenSubKey(getRegKeyPath(soundRowData.SoundName), True)
+                ' Opened writable, and made where missing, because SetValue needs write access;
+                ' every listed event gets the same path.
+                key = My.Computer.Registry.CurrentUser.CreateSubKey(getRegKeyPath(soundRowData.SoundName))
                 key.SetValue("", soundPath, RegistryValueKind.String)
+                key.Close()
             Next
 
         End Sub
@@ -63,21 +68,22 @@ Namespace RegistrySounds
             Dim key As RegistryKey
             ' Only events named in the file change; all others keep their current sound.
             For Each soundRowData As RegSound.RegSoundRow In dt
-                key = My.Computer.Registry.CurrentUser.OpenSubKey(getRegKeyPath(soundRowData.SoundName), True)
+                key = My.Computer.Registry.CurrentUser.CreateSubKey(getRegKeyPath(soundRowData.SoundName))
                 key.SetValue("", soundRowData.SoundFile, RegistryValueKind.String)
+                key.Close()
             Next
 
         End Sub
 
         Public Sub PlayRegistrySound(ByVal soundFile As String)
 
-            ' An empty file name plays nothing.
+            ' An empty file name plays nothing; a bare file name plays from the system media folder.
             If soundFile <> "" Then
                 Dim i As Integer = soundFile.IndexOf("\"c)
-                If i <> 0 Then
+                If i <> -1 Then
 
                 Else
-                    soundFile = "%SystemRoot%" & "\\" & "media" & "\\" & soundFile
+                    soundFile = IO.Path.Combine(Environment.ExpandEnvironmentVariables("%SystemRoot%"), "media", soundFile)
                 End If
 
                 My.Computer.Audio.Play(soundFile)
