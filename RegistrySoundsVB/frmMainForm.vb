@@ -66,10 +66,7 @@ Public Class frmMainForm
         ' Column 2 is the Play image column and the file name sits in column 1, so reordering the
         ' designer columns breaks this lookup. A click on the header (row -1) plays nothing.
         If e.ColumnIndex = 2 AndAlso e.RowIndex >= 0 Then
-            Dim t As DataGridViewTextBoxCell = Me.RegSoundDataGridView.Rows(e.RowIndex).Cells(e.ColumnIndex - 1)
-
-
-            myReg.PlayRegistrySound(t.Value.ToString())
+            myReg.PlayRegistrySound(Me.RegSoundDataGridView.Rows(e.RowIndex).Cells(e.ColumnIndex - 1).Value.ToString())
 
         End If
 

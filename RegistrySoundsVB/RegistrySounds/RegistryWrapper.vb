@@ -13,19 +13,17 @@ Namespace RegistrySounds
 
         Public Function GetSystemSound() As RegSound.RegSoundDataTable
 
-            Dim regKey As RegistryKey = Registry.CurrentUser
-            Dim soundKey As String = hivePrefix
-            Dim key As RegistryKey = regKey.OpenSubKey(soundKey)
+            Dim key As RegistryKey = Registry.CurrentUser.OpenSubKey(hivePrefix)
             Dim keys As String() = key.GetSubKeyNames()
             key.Close()
             Dim soundDataTable As New RegSound.RegSoundDataTable()
             Dim soundData As RegSound.RegSoundRow
-            For Each s As String In keys
+            For Each soundName As String In keys
                 soundData = soundDataTable.NewRegSoundRow()
-                soundData.SoundName = s
+                soundData.SoundName = soundName
                 ' The empty name reads the key's default value, which is the event's sound file; an
                 ' event with no .current key or no value has none.
-                key = My.Computer.Registry.CurrentUser.OpenSubKey(getRegKeyPath(s))
+                key = My.Computer.Registry.CurrentUser.OpenSubKey(getRegKeyPath(soundName))
                 soundData.SoundFile = If(key?.GetValue(""), "")
                 key?.Close()
                 soundDataTable.Rows.Add(soundData)
@@ -79,10 +77,7 @@ Namespace RegistrySounds
 
             ' An empty file name plays nothing; a bare file name plays from the system media folder.
             If soundFile <> "" Then
-                Dim i As Integer = soundFile.IndexOf("\"c)
-                If i <> -1 Then
-
-                Else
+                If soundFile.IndexOf("\"c) = -1 Then
                     soundFile = IO.Path.Combine(Environment.ExpandEnvironmentVariables("%SystemRoot%"), "media", soundFile)
                 End If
 
